@@ -1,0 +1,89 @@
+Imports System.Net.Mail
+
+Public Class Form5
+    Dim email As New MailMessage()
+    Dim smtp As New SmtpClient
+    Dim mail As MailAddress
+    Dim intro As String
+    Dim outro As String
+    Dim tofield As String
+
+    Private Sub sendbutton_Click(sender As Object, e As EventArgs) Handles sendbutton.Click
+        intro = "DRADETO has initiated an employee finance change. Below you will find the information you need to perform employee finance change tasks."
+        outro = "Please email HR if you have any questions." + "<br>"
+
+        ' The message is a form field reused on every click, so the previous recipients are
+        ' cleared or they would pile up across sends.
+        email.To.Clear()
+        email.CC.Clear()
+        email.Subject = "Finance Notification" + " (" + empname.Text + ")"
+        email.IsBodyHtml = True
+        email.Body = "<img src=" + Chr(34) + "https://www.hr-portal.example/wp-content/uploads/2019/05/hrlogoweb.png" + Chr(34) + ">" + "<br><br>"
+        email.Body += intro + "<br><br>" + "Name: " + empname.Text + "<br>" + "Worker's Comp: " + empwcomp.Text + "<br>" + "Effective Date: " + empchange.Value.Date + "<br>" + "Salary: " + empsalary.Text + "<br>" + "2nd Shift: " + empshift2.Text + "<br>" + "3rd Shift: " + empshift3.Text + "<br>" + "End of Tour Bonus: " + emptourbonus.Text + "<br>" + "Vacation: " + empvac.Text + "<br>" + "Holiday: " + emphol.Text + "<br>" + "Floating Holiday: " + empfhol.Text + "<br>" + "Sick Days: " + empsick.Text + "<br>" + "Timesheet Approver: " + emptappr.Text + "<br>" + "Health/Wellness: " + emphw.Text + "<br>" + "Additional Notes: " + empnotes.Text + "<br><br>" + outro
+        email.Body += "<br><br>" + "<img src=" + Chr(34) + "https://www.hr-portal.example/wp-content/uploads/2019/05/DRADETO-Button.png" + Chr(34) + ">"
+        ' Finance settings left empty are skipped, so up to six recipients can be configured.
+        If My.Settings.Finance1.Length > 0 Then
+            email.To.Add(My.Settings.Finance1)
+        End If
+        If My.Settings.Finance2.Length > 0 Then
+            email.To.Add(My.Settings.Finance2)
+        End If
+        If My.Settings.Finance3.Length > 0 Then
+            email.To.Add(My.Settings.Finance3)
+        End If
+        If My.Settings.Finance4.Length > 0 Then
+            email.To.Add(My.Settings.Finance4)
+        End If
+        If My.Settings.Finance5.Length > 0 Then
+            email.To.Add(My.Settings.Finance5)
+        End If
+        If My.Settings.Finance6.Length > 0 Then
+            email.To.Add(My.Settings.Finance6)
+        End If
+        email.CC.Add(My.Settings.HRGroup)
+
+
+        smtp.EnableSsl = True
+        ' With EnableSsl on port 587, SmtpClient upgrades the connection with STARTTLS.
+        smtp.Port = 587
+        smtp.Host = "smtp.office365.com"
+        tofield = My.Settings.HRUser
+        email.From = New MailAddress(My.Settings.HRRep)
+        ' The sign-in name comes from settings, and the password is whatever was typed for this
+        ' send.
+        smtp.Credentials = New Net.NetworkCredential(tofield, hrpass.Text)
+
+        ' If Send throws, the confirmation and the password clearing below are skipped.
+        smtp.Send(email)
+        MsgBox("Finance emails have been dispatched.", MsgBoxStyle.OkOnly, "Confirmation")
+        hrpass.Text = ""
+
+    End Sub
+
+    Private Sub Form5_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        'Close the current form and show the original form
+        Me.Hide()
+        StartupForm.Show()
+    End Sub
+
+    Private Sub Form5_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        HRName.Text = "Rep: " + My.Settings.HRName
+        'Make Date Custom Format
+        empchange.Format = DateTimePickerFormat.Custom
+        ' A single-space custom format shows the picker blank until a date is chosen.
+        empchange.CustomFormat = " "
+
+    End Sub
+
+    ''' <summary>
+    ''' The first date change switches from the blank format to the short date display.
+    ''' </summary>
+    Private Sub empchange_valuechanged(sender As Object, e As EventArgs) Handles empchange.ValueChanged
+        If (empchange.Format = DateTimePickerFormat.Custom) Then
+            If (empchange.CustomFormat = " ") Then
+                empchange.Format = DateTimePickerFormat.Short
+            End If
+        End If
+    End Sub
+
+End Class
