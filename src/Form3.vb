@@ -53,7 +53,7 @@ Public Class Form3
         'Identify  email strings
         smtp.EnableSsl = True
         smtp.Port = 587
-        smtp.Host = "smtp.office365.com"
+        smtp.Host = My.Settings.SmtpHost
         tofield = My.Settings.HRUser
         email.From = New MailAddress(My.Settings.HRRep)
         smtp.Credentials = New Net.NetworkCredential(tofield, hrpass.Text)
@@ -93,7 +93,7 @@ Public Class Form3
         'Identify  email strings
         smtp.EnableSsl = True
         smtp.Port = 587
-        smtp.Host = "smtp.office365.com"
+        smtp.Host = My.Settings.SmtpHost
         tofield = My.Settings.HRUser
         email.From = New MailAddress(My.Settings.HRRep)
         smtp.Credentials = New Net.NetworkCredential(tofield, hrpass.Text)

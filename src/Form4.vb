@@ -109,7 +109,7 @@ Public Class Form4
 
         smtp.EnableSsl = True
         smtp.Port = 587
-        smtp.Host = "smtp.office365.com"
+        smtp.Host = My.Settings.SmtpHost
         tofield = My.Settings.HRUser
         email.From = New MailAddress(My.Settings.HRRep)
 

@@ -46,7 +46,7 @@ Public Class Form5
         smtp.EnableSsl = True
         ' With EnableSsl on port 587, SmtpClient upgrades the connection with STARTTLS.
         smtp.Port = 587
-        smtp.Host = "smtp.office365.com"
+        smtp.Host = My.Settings.SmtpHost
         tofield = My.Settings.HRUser
         email.From = New MailAddress(My.Settings.HRRep)
         ' The sign-in name comes from settings, and the password is whatever was typed for this

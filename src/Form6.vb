@@ -92,7 +92,7 @@ Public Class Form6
         smtp.EnableSsl = True
         ' With EnableSsl on port 587, SmtpClient upgrades the connection with STARTTLS.
         smtp.Port = 587
-        smtp.Host = "smtp.office365.com"
+        smtp.Host = My.Settings.SmtpHost
 
         tofield = My.Settings.HRUser
 
@@ -150,7 +150,7 @@ Public Class Form6
 
         smtp.EnableSsl = True
         smtp.Port = 587
-        smtp.Host = "smtp.office365.com"
+        smtp.Host = My.Settings.SmtpHost
 
         tofield = My.Settings.HRUser
 

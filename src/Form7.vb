@@ -67,7 +67,7 @@ Public Class Form7
         smtp.EnableSsl = True
         'enters SMTP email client info
         smtp.Port = 587
-        smtp.Host = "smtp.office365.com"
+        smtp.Host = My.Settings.SmtpHost
         ' tofield holds the saved user name used as the login for the credential, not a recipient.
         tofield = My.Settings.HRUser
         email.From = New System.Net.Mail.MailAddress(My.Settings.HRRep)

@@ -67,7 +67,7 @@ Public Class Form8
 
         smtp.EnableSsl = True
         smtp.Port = 587
-        smtp.Host = "smtp.office365.com"
+        smtp.Host = My.Settings.SmtpHost
 
         tofield = My.Settings.HRUser
         email.From = New MailAddress(My.Settings.HRRep)

@@ -233,6 +233,14 @@ Namespace My
                 Me("Pii2") = value
             End Set
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("smtp.office365.com")> _
+        Public ReadOnly Property SmtpHost() As String
+            Get
+                Return CType(Me("SmtpHost"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
