@@ -1,7 +1,12 @@
 #!/usr/bin/env bash
-# Builds HRNotifier and starts it on this display, or under Xvfb where there is none.
+# Builds HRNotifier, starts the stand-ins it sends and prints to, and starts it on this display,
+# or under Xvfb where there is none.
 set -euo pipefail
 cd "$(dirname "$0")"
+. stubs/stand-ins.sh
 dotnet build src -nologo -v q
 exe=src/bin/Debug/net48/HRNotifier.exe
+sed -i 's|<value>smtp.office365.com</value>|<value>localhost</value>|' "$exe.config"
+start_smtp hrnotifier "$HOME/HRNotifier-mail"
+echo "Sending through the SMTP stand-in: type the password hrnotifier; messages land in ~/HRNotifier-mail"
 if [ -n "${DISPLAY:-}" ]; then mono "$exe"; else xvfb-run -a mono "$exe"; fi
