@@ -2,29 +2,41 @@ Public Class SettingsTests
     <Fact>
     Sub SavedSettingsFillANewSettingsWindowAndTheRepLabel()
         Ui.Run(Sub()
-                   Dim start = My.Forms.StartupForm
-                   start.Show()
-                   start.setbutton.PerformClick()
-                   Dim typed = Boxes(My.Forms.Form7).Select(Function(box, i) box.Name & i & "@example.com").ToArray()
+                   Dim settings = Ui.Open(Of Form7)(Function(start) start.setbutton)
+                   Dim typed = Mail.Boxes(settings).Select(Function(box, i) box.Name & i & "@example.com").ToArray()
                    For i = 0 To typed.Length - 1
-                       Boxes(My.Forms.Form7)(i).Text = typed(i)
+                       Mail.Boxes(settings)(i).Text = typed(i)
                    Next
-                   Assert.Equal("Confirmation", Ui.ClickAndConfirm(My.Forms.Form7.Button1))
-                   My.Forms.Form7.Close()
+                   Assert.Equal("Confirmation", Ui.ClickAndConfirm(settings.Button1))
+                   settings.Close()
 
-                   start.setbutton.PerformClick()
-                   Assert.Equal(typed, Boxes(My.Forms.Form7).Select(Function(box) box.Text))
-                   My.Forms.Form7.Close()
-                   start.itinbutton.PerformClick()
-                   Assert.Equal("Rep: " & typed(2), My.Forms.Form8.HRName.Text)
-                   My.Forms.Form8.Close()
+                   Dim reopened = Ui.Open(Of Form7)(Function(start) start.setbutton)
+                   Assert.Equal(typed, Mail.Boxes(reopened).Select(Function(box) box.Text))
+                   reopened.Close()
+                   Dim itinerary = Ui.Open(Of Form8)(Function(start) start.itinbutton)
+                   Assert.Equal("Rep: " & typed(2), itinerary.HRName.Text)
+                   itinerary.Close()
                End Sub)
     End Sub
 
-    Private Function Boxes(settings As Form7) As TextBox()
-        Return {settings.emphrrep, settings.emphruser, settings.emphrname, settings.emphremail,
-                settings.gen1, settings.gen2, settings.gen3, settings.gen4, settings.gen5, settings.gen6,
-                settings.fin1, settings.fin2, settings.fin3, settings.fin4, settings.fin5, settings.fin6,
-                settings.pii1, settings.pii2}
-    End Function
+    <Fact>
+    Sub TestSettingsSendsToTheRepCopyingTheGroupAndIsDisabledAgain()
+        Ui.Run(Sub()
+                   Mail.SaveSettings()
+                   Dim settings = Ui.Open(Of Form7)(Function(start) start.setbutton)
+                   Assert.False(settings.Button2.Enabled)
+                   settings.hrpass.Text = Mail.Password
+                   Assert.True(settings.Button2.Enabled)
+                   Assert.Equal("Confirmation", Ui.ClickAndConfirm(settings.Button2))
+                   Assert.Equal("", settings.hrpass.Text)
+                   Assert.False(settings.Button2.Enabled)
+                   settings.Close()
+               End Sub)
+        Dim sent = Mail.Received().Single()
+        Assert.Equal("HRNotifier Test Email", sent.Header("Subject"))
+        Assert.Equal("rep@hr.example", sent.Header("From"))
+        Assert.Equal({"rep@hr.example"}, sent.List("To"))
+        Assert.Equal({"group@hr.example"}, sent.List("Cc"))
+        Assert.Contains("Test Successful.", sent.Body)
+    End Sub
 End Class

@@ -14,6 +14,8 @@ Module Ui
     Private ReadOnly worker As Thread = StartWorker()
 
     Private Function StartWorker() As Thread
+        ' The sends go to the SMTP stand-in on this machine.
+        My.Settings("SmtpHost") = "localhost"
         Dim thread As New Thread(Sub()
                                      For Each action In work.GetConsumingEnumerable()
                                          action()
@@ -41,6 +43,13 @@ Module Ui
         End Using
         If failure IsNot Nothing Then failure.Throw()
     End Sub
+
+    ''' <summary>Shows the start window, clicks one of its buttons and returns the window it opens.</summary>
+    Function Open(Of T As Form)(button As Func(Of StartupForm, Button)) As T
+        My.Forms.StartupForm.Show()
+        button(My.Forms.StartupForm).PerformClick()
+        Return Application.OpenForms.OfType(Of T)().Single(Function(form) form.Visible)
+    End Function
 
     Sub Click(control As Control)
         Try
