@@ -1,6 +1,7 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks.Printing.PrintForm (Visual Basic PowerPacks),
-' which cannot be had here. It holds only the members the settings window uses: Print draws the
-' form into a bitmap and prints it through System.Drawing.Printing.PrintDocument.
+' which cannot be had here. It holds only the members the settings window uses: Print copies the
+' form's client area, as it stands on the screen, into a bitmap and prints it through
+' System.Drawing.Printing.PrintDocument. (Mono's DrawToBitmap leaves out a form's controls.)
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Drawing.Printing
@@ -22,8 +23,10 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         End Sub
 
         Public Sub Print()
-            Using image As New Bitmap(Form.Width, Form.Height), document As New PrintDocument()
-                Form.DrawToBitmap(image, New Rectangle(0, 0, image.Width, image.Height))
+            Using image As New Bitmap(Form.ClientSize.Width, Form.ClientSize.Height), document As New PrintDocument()
+                Using canvas = Graphics.FromImage(image)
+                    canvas.CopyFromScreen(Form.PointToScreen(Point.Empty), Point.Empty, Form.ClientSize)
+                End Using
                 document.DocumentName = DocumentName
                 If PrinterSettings IsNot Nothing Then document.PrinterSettings = PrinterSettings
                 AddHandler document.PrintPage, Sub(sender, e) e.Graphics.DrawImage(image, e.MarginBounds.Location)
