@@ -8,5 +8,6 @@ dotnet build src -nologo -v q
 exe=src/bin/Debug/net48/HRNotifier.exe
 sed -i 's|<value>smtp.office365.com</value>|<value>localhost</value>|' "$exe.config"
 start_smtp hrnotifier "$HOME/HRNotifier-mail"
+start_printer
 echo "Sending through the SMTP stand-in: type the password hrnotifier; messages land in ~/HRNotifier-mail"
 if [ -n "${DISPLAY:-}" ]; then mono "$exe"; else xvfb-run -a mono "$exe"; fi

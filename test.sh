@@ -6,4 +6,5 @@ cd "$(dirname "$0")"
 . stubs/stand-ins.sh
 export SMTP_STANDIN_PASSWORD=test-$RANDOM SMTP_STANDIN_FOLDER=$(mktemp -d)/mail
 start_smtp "$SMTP_STANDIN_PASSWORD" "$SMTP_STANDIN_FOLDER"
+start_printer
 xvfb-run -a dotnet test tests

@@ -15,3 +15,12 @@ start_smtp() {
   done
   echo "The SMTP stand-in did not start:" >&2; cat "$log" >&2; return 1
 }
+
+# start_printer: CUPS, started when it is not running, with a CUPS-PDF queue as the default
+# printer; what is printed lands as a PDF in ~/PDF.
+start_printer() {
+  pgrep -x cupsd >/dev/null || cupsd
+  for _ in $(seq 50); do lpstat -r 2>/dev/null | grep -q "is running" && break; sleep 0.2; done
+  lpstat -v PDF >/dev/null 2>&1 || lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
+  lpadmin -d PDF
+}
