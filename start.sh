@@ -10,4 +10,4 @@ sed -i 's|<value>smtp.office365.com</value>|<value>localhost</value>|' "$exe.con
 start_smtp hrnotifier "$HOME/HRNotifier-mail"
 start_printer
 echo "Sending through the SMTP stand-in: type the password hrnotifier; messages land in ~/HRNotifier-mail"
-if [ -n "${DISPLAY:-}" ]; then mono "$exe"; else xvfb-run -a mono "$exe"; fi
+if [ -n "${DISPLAY:-}" ]; then mono "$exe"; else xvfb-run -a -s "-screen 0 1024x768x24" mono "$exe"; fi

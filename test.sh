@@ -7,4 +7,4 @@ cd "$(dirname "$0")"
 export SMTP_STANDIN_PASSWORD=test-$RANDOM SMTP_STANDIN_FOLDER=$(mktemp -d)/mail
 start_smtp "$SMTP_STANDIN_PASSWORD" "$SMTP_STANDIN_FOLDER"
 start_printer
-xvfb-run -a dotnet test tests
+xvfb-run -a -s "-screen 0 1024x768x24" dotnet test tests

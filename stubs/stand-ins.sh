@@ -20,7 +20,7 @@ start_smtp() {
 # printer; what is printed lands as a PDF in ~/PDF.
 start_printer() {
   pgrep -x cupsd >/dev/null || cupsd
-  for _ in $(seq 50); do lpstat -r 2>/dev/null | grep -q "is running" && break; sleep 0.2; done
+  for _ in $(seq 50); do lpstat -r 2>/dev/null | grep -q "scheduler is running" && break; sleep 0.2; done
   lpstat -v PDF >/dev/null 2>&1 || lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
   lpadmin -d PDF
 }
