@@ -18,14 +18,14 @@ Public Class Form3
         email.Subject = "Separation General Notification (" & empname.Text & ")"
         email.IsBodyHtml = True
         email.Body = "<img src=""https://www.contoso.example/wp-content/uploads/2019/05/hrlogoweb.png""><br><br>"
-        ' A reason code must be picked before sending; with nothing selected SelectedItem is
-        ' Nothing and the ToString call fails.
+        ' The reason code is sent as the box shows it, blank when none is picked, as is a date
+        ' that was never picked.
         email.Body &= intro &
                 "<br><br>Name: " & empname.Text &
                 "<br>Position/Title: " & emptitle.Text &
                 "<br>Location: " & emploc.Text &
-                "<br>Separation Date: " & CStr(empend.Value.Date()) &
-                "<br>Reason Code: " & empcode.SelectedItem.ToString() &
+                "<br>Separation Date: " & If(empend.Format = DateTimePickerFormat.Custom, "", CStr(empend.Value.Date())) &
+                "<br>Reason Code: " & empcode.Text &
                 "<br>Reason Description: " & empreason.Text &
                 "<br><br>" & outro
         email.Body &= "<br><br><img src=""https://www.contoso.example/wp-content/uploads/2019/05/Company-Button.png"">"
@@ -74,8 +74,8 @@ Public Class Form3
                 "<br><br>Name: " & empname.Text &
                 "<br>Position/Title: " & emptitle.Text &
                 "<br>Location: " & emploc.Text &
-                "<br>Separation Date: " & CStr(empend.Value.Date()) &
-                "<br>Reason Code: " & empcode.SelectedItem.ToString() &
+                "<br>Separation Date: " & If(empend.Format = DateTimePickerFormat.Custom, "", CStr(empend.Value.Date())) &
+                "<br>Reason Code: " & empcode.Text &
                 "<br>Reason Description: " & empreason.Text &
                 "<br>Finance Only Note: " & empFinNote.Text &
                 "<br><br>" & outro
@@ -120,8 +120,8 @@ Public Class Form3
 
         'Set initial date of dateTimePicker to blank
         empend.Format = DateTimePickerFormat.Custom
-        ' A single-space custom format shows the picker as blank, but Value still holds a date, so
-        ' an untouched picker sends the date it was created with.
+        ' A single-space custom format shows the picker as blank. Value still holds a date, so the
+        ' send leaves the date blank while the format is custom.
         empend.CustomFormat = " "
     End Sub
 

@@ -23,7 +23,8 @@ Public Class Form4
         email.IsBodyHtml = True
 
         email.Body = "<img src=""https://www.contoso.example/wp-content/uploads/2019/05/hrlogoweb.png"">" & "<br><br>"
-        email.Body += intro & "<br><br>" & "Name: " & empname.Text & "<br>" & "Position/Title: " & emptitle.Text & "<br>" & "Labor Cat: " & emplabor.Text & "<br>" & "Charge: " & empcharge.Text & "<br>" & "Effective Date: " & empchange.Value.Date & "<br>" & "Supervisor: " & empsuper.Text & "<br>" & "Location: " & emploc.Text & "<br>" & "Program: " & empprog.Text & "<br>" & "CBA: " & empcba.Text & "<br>" & "Technology Needs: " & emptech.Text & "<br>" & "Additional Notes: " & empnotes.Text & "<br><br>" & outro
+        ' A date never picked is left blank.
+        email.Body += intro & "<br><br>" & "Name: " & empname.Text & "<br>" & "Position/Title: " & emptitle.Text & "<br>" & "Labor Cat: " & emplabor.Text & "<br>" & "Charge: " & empcharge.Text & "<br>" & "Effective Date: " & If(empchange.Format = DateTimePickerFormat.Custom, "", CStr(empchange.Value.Date)) & "<br>" & "Supervisor: " & empsuper.Text & "<br>" & "Location: " & emploc.Text & "<br>" & "Program: " & empprog.Text & "<br>" & "CBA: " & empcba.Text & "<br>" & "Technology Needs: " & emptech.Text & "<br>" & "Additional Notes: " & empnotes.Text & "<br><br>" & outro
         email.Body += "<br><br>" & "<img src=""https://www.contoso.example/wp-content/uploads/2019/05/Contoso-Button.png"">"
 
         If My.Settings.General1.Length > 0 Then
@@ -131,7 +132,7 @@ Public Class Form4
     Private Sub Form4_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         HRName.Text = "Rep: " + My.Settings.HRName
         ' A single-space custom format shows the picker blank until the user picks a date. Value
-        ' still holds a date meanwhile, and the body uses it regardless.
+        ' still holds a date meanwhile, so the body leaves the date blank while the format is custom.
         empchange.Format = DateTimePickerFormat.Custom
         empchange.CustomFormat = " "
     End Sub

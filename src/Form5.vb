@@ -19,7 +19,8 @@ Public Class Form5
         email.Subject = "Finance Notification" + " (" + empname.Text + ")"
         email.IsBodyHtml = True
         email.Body = "<img src=" + Chr(34) + "https://www.hr-portal.example/wp-content/uploads/2019/05/hrlogoweb.png" + Chr(34) + ">" + "<br><br>"
-        email.Body += intro + "<br><br>" + "Name: " + empname.Text + "<br>" + "Worker's Comp: " + empwcomp.Text + "<br>" + "Effective Date: " + empchange.Value.Date + "<br>" + "Salary: " + empsalary.Text + "<br>" + "2nd Shift: " + empshift2.Text + "<br>" + "3rd Shift: " + empshift3.Text + "<br>" + "End of Tour Bonus: " + emptourbonus.Text + "<br>" + "Vacation: " + empvac.Text + "<br>" + "Holiday: " + emphol.Text + "<br>" + "Floating Holiday: " + empfhol.Text + "<br>" + "Sick Days: " + empsick.Text + "<br>" + "Timesheet Approver: " + emptappr.Text + "<br>" + "Health/Wellness: " + emphw.Text + "<br>" + "Additional Notes: " + empnotes.Text + "<br><br>" + outro
+        ' A date never picked is left blank.
+        email.Body += intro + "<br><br>" + "Name: " + empname.Text + "<br>" + "Worker's Comp: " + empwcomp.Text + "<br>" + "Effective Date: " + If(empchange.Format = DateTimePickerFormat.Custom, "", CStr(empchange.Value.Date)) + "<br>" + "Salary: " + empsalary.Text + "<br>" + "2nd Shift: " + empshift2.Text + "<br>" + "3rd Shift: " + empshift3.Text + "<br>" + "End of Tour Bonus: " + emptourbonus.Text + "<br>" + "Vacation: " + empvac.Text + "<br>" + "Holiday: " + emphol.Text + "<br>" + "Floating Holiday: " + empfhol.Text + "<br>" + "Sick Days: " + empsick.Text + "<br>" + "Timesheet Approver: " + emptappr.Text + "<br>" + "Health/Wellness: " + emphw.Text + "<br>" + "Additional Notes: " + empnotes.Text + "<br><br>" + outro
         email.Body += "<br><br>" + "<img src=" + Chr(34) + "https://www.hr-portal.example/wp-content/uploads/2019/05/DRADETO-Button.png" + Chr(34) + ">"
         ' Finance settings left empty are skipped, so up to six recipients can be configured.
         If My.Settings.Finance1.Length > 0 Then
@@ -70,7 +71,8 @@ Public Class Form5
         HRName.Text = "Rep: " + My.Settings.HRName
         'Make Date Custom Format
         empchange.Format = DateTimePickerFormat.Custom
-        ' A single-space custom format shows the picker blank until a date is chosen.
+        ' A single-space custom format shows the picker blank until a date is chosen, and the body
+        ' leaves the date blank meanwhile.
         empchange.CustomFormat = " "
 
     End Sub

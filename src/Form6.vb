@@ -33,7 +33,8 @@ Public Class Form6
         ' This assigns rather than appends, so no text from an earlier send carries over.
         email.Body = "<img src=""https://www.northbridge.example/wp-content/uploads/2019/05/hrlogoweb.png"">" + "<br><br>"
         'Set the body of the email -- .Body = email.Body adds to the previous body. Otherwise might be overwritten.
-        email.Body = email.Body + intro + "<br><br>" + "Name: " + empname.Text + "<br>" + "Personal Email: " + empemail.Text + "<br>" + "Personal Phone: " + empphone.Text + "<br>" + "Position/Title: " + emptitle.Text + "<br>" + "Start Date: " + empstart.Value.Date + "<br>" + "Supervisor: " + empsuper.Text + "<br>" + "Location: " + emploc.Text + "<br>" + "Program: " + empprog.Text + "<br>" + "Technology Needs: " + emptech.Text + "<br>" + "Additional Notes: " + empnotes.Text + "<br><br>" + outro
+        ' A date never picked is left blank.
+        email.Body = email.Body + intro + "<br><br>" + "Name: " + empname.Text + "<br>" + "Personal Email: " + empemail.Text + "<br>" + "Personal Phone: " + empphone.Text + "<br>" + "Position/Title: " + emptitle.Text + "<br>" + "Start Date: " + If(empstart.Format = DateTimePickerFormat.Custom, "", CStr(empstart.Value.Date)) + "<br>" + "Supervisor: " + empsuper.Text + "<br>" + "Location: " + emploc.Text + "<br>" + "Program: " + empprog.Text + "<br>" + "Technology Needs: " + emptech.Text + "<br>" + "Additional Notes: " + empnotes.Text + "<br><br>" + outro
 
         email.Body = email.Body + "<br><br>" + "<img src=""https://www.northbridge.example/wp-content/uploads/2019/05/Northbridge-Button.png"">"
 
@@ -116,7 +117,7 @@ Public Class Form6
         email.IsBodyHtml = True
         email.Body = "<img src=""https://www.northbridge.example/wp-content/uploads/2019/05/hrlogoweb.png"">" + "<br><br>"
         'Set the body of the email -- .Body = email.Body adds to the previous body. Otherwise might be overwritten.
-        email.Body = email.Body + intro + "<br><br>" + "Name: " + empname.Text + "<br>" + "Personal Email: " + empemail.Text + "<br>" + "Personal Phone: " + empphone.Text + "<br>" + "Position/Title: " + emptitle.Text + "<br>" + "Agency: " + empagency.Text + "<br>" + "Start Date: " + empstart.Value.Date + "<br>" + "Supervisor: " + empsuper.Text + "<br>" + "Location: " + emploc.Text + "<br>" + "Program: " + empprog.Text + "<br>" + "Bill Rate: " + empbillrate.Text + "<br>" + "Timesheet Approver: " + emptappr.Text + "<br>" + "Additional Notes: " + empnotes.Text + "<br><br>" + outro
+        email.Body = email.Body + intro + "<br><br>" + "Name: " + empname.Text + "<br>" + "Personal Email: " + empemail.Text + "<br>" + "Personal Phone: " + empphone.Text + "<br>" + "Position/Title: " + emptitle.Text + "<br>" + "Agency: " + empagency.Text + "<br>" + "Start Date: " + If(empstart.Format = DateTimePickerFormat.Custom, "", CStr(empstart.Value.Date)) + "<br>" + "Supervisor: " + empsuper.Text + "<br>" + "Location: " + emploc.Text + "<br>" + "Program: " + empprog.Text + "<br>" + "Bill Rate: " + empbillrate.Text + "<br>" + "Timesheet Approver: " + emptappr.Text + "<br>" + "Additional Notes: " + empnotes.Text + "<br><br>" + outro
 
 
         email.Body = email.Body + "<br><br>" + "<img src=""https://www.northbridge.example/wp-content/uploads/2019/05/Northbridge-Button.png"">"
@@ -179,7 +180,7 @@ Public Class Form6
         empstart.Format = DateTimePickerFormat.Custom
 
         ' A single space as the custom format shows the picker blank until a date is chosen. Value
-        ' still holds its default, which is today, so that date is sent if nobody picks one.
+        ' still holds its default, which is today, so the bodies leave the date blank meanwhile.
         empstart.CustomFormat = " "
 
     End Sub

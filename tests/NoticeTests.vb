@@ -6,6 +6,14 @@ Public Class NoticeTests
     Private Shared ReadOnly Picked As New Date(2026, 12, 31)
     Private Shared ReadOnly Copied As String() = {"boss@corp.example", "it@corp.example", "desk@corp.example", "badge@corp.example", "fleet@corp.example"}
 
+    ''' <summary>The start window's button for each sending form, and the form's date picker, password box and send button.</summary>
+    Private Shared ReadOnly SendingForms As New Dictionary(Of Func(Of StartupForm, Button), Func(Of Form, Control())) From {
+        {Function(start) start.sepbutton, Function(f) {DirectCast(f, Form3).empend, DirectCast(f, Form3).hrpass, DirectCast(f, Form3).sendbutton}},
+        {Function(start) start.pcbutton, Function(f) {DirectCast(f, Form4).empchange, DirectCast(f, Form4).hrpass, DirectCast(f, Form4).sendbutton}},
+        {Function(start) start.finbutton, Function(f) {DirectCast(f, Form5).empchange, DirectCast(f, Form5).hrpass, DirectCast(f, Form5).sendbutton}},
+        {Function(start) start.tempbutton, Function(f) {DirectCast(f, Form6).empstart, DirectCast(f, Form6).hrpass, DirectCast(f, Form6).sendbutton}},
+        {Function(start) start.itinbutton, Function(f) {DirectCast(f, Form8).empchange, DirectCast(f, Form8).hrpass, DirectCast(f, Form8).sendbutton}}}
+
     Private Shared Sub FillCopies(ParamArray boxes As TextBox())
         For i = 0 To boxes.Length - 1
             boxes(i).Text = Copied(i)
@@ -163,16 +171,10 @@ Public Class NoticeTests
     Sub EverySendingFormShowsTheRepAndABlankDateUntilOneIsPicked()
         Ui.Run(Sub()
                    Mail.SaveSettings()
-                   Dim forms As New Dictionary(Of Func(Of StartupForm, Button), Func(Of Form, DateTimePicker)) From {
-                       {Function(start) start.sepbutton, Function(form) DirectCast(form, Form3).empend},
-                       {Function(start) start.pcbutton, Function(form) DirectCast(form, Form4).empchange},
-                       {Function(start) start.finbutton, Function(form) DirectCast(form, Form5).empchange},
-                       {Function(start) start.tempbutton, Function(form) DirectCast(form, Form6).empstart},
-                       {Function(start) start.itinbutton, Function(form) DirectCast(form, Form8).empchange}}
-                   For Each pair In forms
+                   For Each pair In SendingForms
                        Dim form = Ui.Open(Of Form)(pair.Key)
                        Assert.Equal("Rep: Pat Rep", form.Controls.Find("HRName", True).Single().Text)
-                       Dim picker = pair.Value(form)
+                       Dim picker = DirectCast(pair.Value(form)(0), DateTimePicker)
                        Assert.Equal(DateTimePickerFormat.Custom, picker.Format)
                        Assert.Equal(" ", picker.CustomFormat)
                        picker.Value = Picked
@@ -196,6 +198,27 @@ Public Class NoticeTests
         Dim expected = Mail.General.Concat(Mail.Finance).Concat(Mail.Pii).Except({"general2@hr.example", "finance6@hr.example", "pii1@hr.example"})
         Assert.Equal(expected, sent.List("To"))
         Assert.Equal({"group@hr.example", "boss@corp.example", "desk@corp.example"}, sent.List("Cc"))
+    End Sub
+
+    <Fact>
+    Sub ADateNeverPickedAndNoReasonCodeAreSentBlank()
+        Ui.Run(Sub()
+                   Mail.SaveSettings()
+                   For Each pair In SendingForms
+                       Dim form = Ui.Open(Of Form)(pair.Key)
+                       Dim controls = pair.Value(form)
+                       SendAndConfirm(form, DirectCast(controls(1), TextBox), controls(2))
+                   Next
+               End Sub)
+        Dim sent = Mail.Received()
+        Assert.Equal(7, sent.Count)
+        AssertBody(sent(0), "Separation Date: ", "Reason Code: ")
+        AssertBody(sent(1), "Separation Date: ", "Reason Code: ")
+        AssertBody(sent(2), "Effective Date: ")
+        AssertBody(sent(3), "Effective Date: ")
+        AssertBody(sent(4), "Start Date: ")
+        AssertBody(sent(5), "Start Date: ")
+        AssertBody(sent(6), "Start Date: ")
     End Sub
 
     <Fact>
