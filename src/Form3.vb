@@ -39,27 +39,34 @@ Public Class Form3
         If My.Settings.General6.Length > 0 Then email.To.Add(My.Settings.General6)
         If My.Settings.Pii1.Length > 0 Then email.To.Add(My.Settings.Pii1)
         If My.Settings.Pii2.Length > 0 Then email.To.Add(My.Settings.Pii2)
-        ' HRGroup is added without a length check, so that setting must hold an address on both
-        ' sends.
-        email.CC.Add(My.Settings.HRGroup)
-        ' Typed addresses go in as entered, so each box must hold an address the CC list accepts
-        ' or Add throws.
-        If empsuper.TextLength > 0 Then email.CC.Add(empsuper.Text)
-        If empadd1.TextLength > 0 Then email.CC.Add(empadd1.Text)
-        If empadd2.TextLength > 0 Then email.CC.Add(empadd2.Text)
-        If empadd3.TextLength > 0 Then email.CC.Add(empadd3.Text)
-        If empadd4.TextLength > 0 Then email.CC.Add(empadd4.Text)
+        ' An address the lists refuse, a refused sign-in or a server that cannot be reached shows
+        ' the error and sends nothing further, leaving the password in the box.
+        Try
+            ' HRGroup is added without a length check, so that setting must hold an address on both
+            ' sends.
+            email.CC.Add(My.Settings.HRGroup)
+            ' Typed addresses go in as entered, so each box must hold an address the CC list accepts
+            ' or Add throws.
+            If empsuper.TextLength > 0 Then email.CC.Add(empsuper.Text)
+            If empadd1.TextLength > 0 Then email.CC.Add(empadd1.Text)
+            If empadd2.TextLength > 0 Then email.CC.Add(empadd2.Text)
+            If empadd3.TextLength > 0 Then email.CC.Add(empadd3.Text)
+            If empadd4.TextLength > 0 Then email.CC.Add(empadd4.Text)
 
-        'Identify  email strings
-        smtp.EnableSsl = True
-        smtp.Port = 587
-        smtp.Host = My.Settings.SmtpHost
-        tofield = My.Settings.HRUser
-        email.From = New MailAddress(My.Settings.HRRep)
-        smtp.Credentials = New Net.NetworkCredential(tofield, hrpass.Text)
-        ' Send blocks; if it throws, the finance notice is not sent and the password stays in the
-        ' box.
-        smtp.Send(email)
+            'Identify  email strings
+            smtp.EnableSsl = True
+            smtp.Port = 587
+            smtp.Host = My.Settings.SmtpHost
+            tofield = My.Settings.HRUser
+            email.From = New MailAddress(My.Settings.HRRep)
+            smtp.Credentials = New Net.NetworkCredential(tofield, hrpass.Text)
+            ' Send blocks; if it throws, the finance notice is not sent and the password stays in the
+            ' box.
+            smtp.Send(email)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End Try
 
 
         'Create email
@@ -88,16 +95,21 @@ Public Class Form3
         If My.Settings.Finance4.Length > 0 Then email.To.Add(My.Settings.Finance4)
         If My.Settings.Finance5.Length > 0 Then email.To.Add(My.Settings.Finance5)
         If My.Settings.Finance6.Length > 0 Then email.To.Add(My.Settings.Finance6)
-        email.CC.Add(My.Settings.HRGroup)
+        Try
+            email.CC.Add(My.Settings.HRGroup)
 
-        'Identify  email strings
-        smtp.EnableSsl = True
-        smtp.Port = 587
-        smtp.Host = My.Settings.SmtpHost
-        tofield = My.Settings.HRUser
-        email.From = New MailAddress(My.Settings.HRRep)
-        smtp.Credentials = New Net.NetworkCredential(tofield, hrpass.Text)
-        smtp.Send(email)
+            'Identify  email strings
+            smtp.EnableSsl = True
+            smtp.Port = 587
+            smtp.Host = My.Settings.SmtpHost
+            tofield = My.Settings.HRUser
+            email.From = New MailAddress(My.Settings.HRRep)
+            smtp.Credentials = New Net.NetworkCredential(tofield, hrpass.Text)
+            smtp.Send(email)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End Try
 
 
         'notify user

@@ -83,40 +83,47 @@ Public Class Form4
             email.To.Add(My.Settings.Pii2)
         End If
 
-        ' HRGroup is added without a length check, so it must hold a valid address.
-        email.CC.Add(My.Settings.HRGroup)
+        ' An address the lists refuse, a refused sign-in or a server that cannot be reached shows
+        ' the error and sends nothing, leaving the password in the box.
+        Try
+            ' HRGroup is added without a length check, so it must hold a valid address.
+            email.CC.Add(My.Settings.HRGroup)
 
-        ' Supervisor and extra fields are used as raw email addresses; text that is not an address
-        ' makes Add throw before anything is sent.
-        If empsuper.TextLength > 0 Then
-            email.CC.Add(empsuper.Text)
-        End If
+            ' Supervisor and extra fields are used as raw email addresses; text that is not an address
+            ' makes Add throw before anything is sent.
+            If empsuper.TextLength > 0 Then
+                email.CC.Add(empsuper.Text)
+            End If
 
-        If empadd1.TextLength > 0 Then
-            email.CC.Add(empadd1.Text)
-        End If
+            If empadd1.TextLength > 0 Then
+                email.CC.Add(empadd1.Text)
+            End If
 
-        If empadd2.TextLength > 0 Then
-            email.CC.Add(empadd2.Text)
-        End If
+            If empadd2.TextLength > 0 Then
+                email.CC.Add(empadd2.Text)
+            End If
 
-        If empadd3.TextLength > 0 Then
-            email.CC.Add(empadd3.Text)
-        End If
+            If empadd3.TextLength > 0 Then
+                email.CC.Add(empadd3.Text)
+            End If
 
-        If empadd4.TextLength > 0 Then
-            email.CC.Add(empadd4.Text)
-        End If
+            If empadd4.TextLength > 0 Then
+                email.CC.Add(empadd4.Text)
+            End If
 
-        smtp.EnableSsl = True
-        smtp.Port = 587
-        smtp.Host = My.Settings.SmtpHost
-        tofield = My.Settings.HRUser
-        email.From = New MailAddress(My.Settings.HRRep)
+            smtp.EnableSsl = True
+            smtp.Port = 587
+            smtp.Host = My.Settings.SmtpHost
+            tofield = My.Settings.HRUser
+            email.From = New MailAddress(My.Settings.HRRep)
 
-        smtp.Credentials = New System.Net.NetworkCredential(tofield, hrpass.Text)
+            smtp.Credentials = New System.Net.NetworkCredential(tofield, hrpass.Text)
 
-        smtp.Send(email)
+            smtp.Send(email)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End Try
         MsgBox("Personnel change emails have been dispatched.", , "Confirmation")
         ' Reached only if Send succeeds; on an exception the password stays in the box.
         hrpass.Text = ""

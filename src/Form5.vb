@@ -41,21 +41,28 @@ Public Class Form5
         If My.Settings.Finance6.Length > 0 Then
             email.To.Add(My.Settings.Finance6)
         End If
-        email.CC.Add(My.Settings.HRGroup)
+        ' An address the lists refuse, a refused sign-in or a server that cannot be reached shows
+        ' the error and sends nothing, leaving the password in the box.
+        Try
+            email.CC.Add(My.Settings.HRGroup)
 
 
-        smtp.EnableSsl = True
-        ' With EnableSsl on port 587, SmtpClient upgrades the connection with STARTTLS.
-        smtp.Port = 587
-        smtp.Host = My.Settings.SmtpHost
-        tofield = My.Settings.HRUser
-        email.From = New MailAddress(My.Settings.HRRep)
-        ' The sign-in name comes from settings, and the password is whatever was typed for this
-        ' send.
-        smtp.Credentials = New Net.NetworkCredential(tofield, hrpass.Text)
+            smtp.EnableSsl = True
+            ' With EnableSsl on port 587, SmtpClient upgrades the connection with STARTTLS.
+            smtp.Port = 587
+            smtp.Host = My.Settings.SmtpHost
+            tofield = My.Settings.HRUser
+            email.From = New MailAddress(My.Settings.HRRep)
+            ' The sign-in name comes from settings, and the password is whatever was typed for this
+            ' send.
+            smtp.Credentials = New Net.NetworkCredential(tofield, hrpass.Text)
 
-        ' If Send throws, the confirmation and the password clearing below are skipped.
-        smtp.Send(email)
+            ' If Send throws, the confirmation and the password clearing below are skipped.
+            smtp.Send(email)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End Try
         MsgBox("Finance emails have been dispatched.", MsgBoxStyle.OkOnly, "Confirmation")
         hrpass.Text = ""
 

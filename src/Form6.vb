@@ -65,45 +65,52 @@ Public Class Form6
             email.To.Add(My.Settings.General6)
         End If
 
-        ' HRGroup is added with no length check, so it must hold an address.
-        email.CC.Add(My.Settings.HRGroup)
+        ' An address the lists refuse, a refused sign-in or a server that cannot be reached shows
+        ' the error and sends nothing further, leaving the password in the box.
+        Try
+            ' HRGroup is added with no length check, so it must hold an address.
+            email.CC.Add(My.Settings.HRGroup)
 
-        'adds supervisor email to HR email cc fields
-        If empsuper.TextLength > 0 Then
-            ' These fields go in as addresses, so they must hold email addresses, not names.
-            email.CC.Add(empsuper.Text)
-        End If
+            'adds supervisor email to HR email cc fields
+            If empsuper.TextLength > 0 Then
+                ' These fields go in as addresses, so they must hold email addresses, not names.
+                email.CC.Add(empsuper.Text)
+            End If
 
-        If empadd1.TextLength > 0 Then
-            email.CC.Add(empadd1.Text)
-        End If
+            If empadd1.TextLength > 0 Then
+                email.CC.Add(empadd1.Text)
+            End If
 
-        If empadd2.TextLength > 0 Then
-            email.CC.Add(empadd2.Text)
-        End If
+            If empadd2.TextLength > 0 Then
+                email.CC.Add(empadd2.Text)
+            End If
 
-        If empadd3.TextLength > 0 Then
-            email.CC.Add(empadd3.Text)
-        End If
+            If empadd3.TextLength > 0 Then
+                email.CC.Add(empadd3.Text)
+            End If
 
-        If empadd4.TextLength > 0 Then
-            email.CC.Add(empadd4.Text)
-        End If
+            If empadd4.TextLength > 0 Then
+                email.CC.Add(empadd4.Text)
+            End If
 
-        smtp.EnableSsl = True
-        ' With EnableSsl on port 587, SmtpClient upgrades the connection with STARTTLS.
-        smtp.Port = 587
-        smtp.Host = My.Settings.SmtpHost
+            smtp.EnableSsl = True
+            ' With EnableSsl on port 587, SmtpClient upgrades the connection with STARTTLS.
+            smtp.Port = 587
+            smtp.Host = My.Settings.SmtpHost
 
-        tofield = My.Settings.HRUser
+            tofield = My.Settings.HRUser
 
-        email.From = New MailAddress(My.Settings.HRRep)
-        ' The login comes from HRUser while the sender comes from HRRep.
-        smtp.Credentials = New System.Net.NetworkCredential(tofield, hrpass.Text)
+            email.From = New MailAddress(My.Settings.HRRep)
+            ' The login comes from HRUser while the sender comes from HRRep.
+            smtp.Credentials = New System.Net.NetworkCredential(tofield, hrpass.Text)
 
-        ' An exception here ends the handler before the finance email is sent, and the password
-        ' stays in the box.
-        smtp.Send(email)
+            ' An exception here ends the handler before the finance email is sent, and the password
+            ' stays in the box.
+            smtp.Send(email)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End Try
 
         'FINANCE
 
@@ -147,18 +154,23 @@ Public Class Form6
             email.To.Add(My.Settings.Finance6)
         End If
 
-        email.CC.Add(My.Settings.HRGroup)
+        Try
+            email.CC.Add(My.Settings.HRGroup)
 
-        smtp.EnableSsl = True
-        smtp.Port = 587
-        smtp.Host = My.Settings.SmtpHost
+            smtp.EnableSsl = True
+            smtp.Port = 587
+            smtp.Host = My.Settings.SmtpHost
 
-        tofield = My.Settings.HRUser
+            tofield = My.Settings.HRUser
 
-        email.From = New MailAddress(My.Settings.HRRep)
-        smtp.Credentials = New System.Net.NetworkCredential(tofield, hrpass.Text)
+            email.From = New MailAddress(My.Settings.HRRep)
+            smtp.Credentials = New System.Net.NetworkCredential(tofield, hrpass.Text)
 
-        smtp.Send(email)
+            smtp.Send(email)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End Try
         MsgBox("Temp Agency emails have been dispatched.", , "Confirmation")
         ' The password is cleared only after both sends succeed.
         hrpass.Text = ""

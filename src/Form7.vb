@@ -60,20 +60,27 @@ Public Class Form7
         email.Body = "<img src=" & Chr(34) & "https://www.company.example/wp-content/uploads/2019/05/hrlogoweb.png" & Chr(34) & ">" & "<br>" & "<br>"
         email.Body += "Test Successful."
         email.Body += "<br>" & "<br>" & "<img src=" & Chr(34) & "https://www.company.example/wp-content/uploads/2019/05/Company-Button.png" & Chr(34) & ">"
-        'add active hr bot user in settings as sender
-        email.To.Add(My.Settings.HRRep)
-        email.CC.Add(My.Settings.HRGroup)
-        ' With EnableSsl, SmtpClient on port 587 upgrades the connection using STARTTLS.
-        smtp.EnableSsl = True
-        'enters SMTP email client info
-        smtp.Port = 587
-        smtp.Host = My.Settings.SmtpHost
-        ' tofield holds the saved user name used as the login for the credential, not a recipient.
-        tofield = My.Settings.HRUser
-        email.From = New System.Net.Mail.MailAddress(My.Settings.HRRep)
-        smtp.Credentials = New System.Net.NetworkCredential(tofield, hrpass.Text)
-        'sends email
-        smtp.Send(email)
+        ' A blank or refused saved address, a refused sign-in or a server that cannot be reached
+        ' shows the error; the password stays and the button stays enabled.
+        Try
+            'add active hr bot user in settings as sender
+            email.To.Add(My.Settings.HRRep)
+            email.CC.Add(My.Settings.HRGroup)
+            ' With EnableSsl, SmtpClient on port 587 upgrades the connection using STARTTLS.
+            smtp.EnableSsl = True
+            'enters SMTP email client info
+            smtp.Port = 587
+            smtp.Host = My.Settings.SmtpHost
+            ' tofield holds the saved user name used as the login for the credential, not a recipient.
+            tofield = My.Settings.HRUser
+            email.From = New System.Net.Mail.MailAddress(My.Settings.HRRep)
+            smtp.Credentials = New System.Net.NetworkCredential(tofield, hrpass.Text)
+            'sends email
+            smtp.Send(email)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End Try
         MsgBox("Test email has been sent.", MsgBoxStyle.OkOnly, "Confirmation")
         hrpass.Text = ""
         ' Clearing hrpass fires TextChanged, which re-enables the button, so disabling must come

@@ -62,18 +62,25 @@ Public Class Form8
             email.To.Add(My.Settings.Pii2)
         End If
 
-        ' HRGroup has no length check, so it must hold a valid address.
-        email.CC.Add(My.Settings.HRGroup)
+        ' An address the lists refuse, a refused sign-in or a server that cannot be reached shows
+        ' the error and sends nothing, leaving the password in the box.
+        Try
+            ' HRGroup has no length check, so it must hold a valid address.
+            email.CC.Add(My.Settings.HRGroup)
 
-        smtp.EnableSsl = True
-        smtp.Port = 587
-        smtp.Host = My.Settings.SmtpHost
+            smtp.EnableSsl = True
+            smtp.Port = 587
+            smtp.Host = My.Settings.SmtpHost
 
-        tofield = My.Settings.HRUser
-        email.From = New MailAddress(My.Settings.HRRep)
-        smtp.Credentials = New System.Net.NetworkCredential(tofield, hrpass.Text)
-        ' If Send throws, the confirmation and the password clearing below are skipped.
-        smtp.Send(email)
+            tofield = My.Settings.HRUser
+            email.From = New MailAddress(My.Settings.HRRep)
+            smtp.Credentials = New System.Net.NetworkCredential(tofield, hrpass.Text)
+            ' If Send throws, the confirmation and the password clearing below are skipped.
+            smtp.Send(email)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End Try
         MsgBox("Itinerary emails have been dispatched.", vbOKOnly, "Confirmation")
         hrpass.Text = ""
     End Sub

@@ -222,20 +222,22 @@ Public Class NoticeTests
     End Sub
 
     <Fact>
-    Sub RefusedPasswordRaisesKeepsThePasswordAndSendsNoFinanceNotice()
+    Sub RefusedPasswordShowsTheErrorKeepsThePasswordAndSendsNothingFurther()
         Ui.Run(Sub()
                    Mail.SaveSettings()
-                   Dim separation = Ui.Open(Of Form3)(Function(start) start.sepbutton)
-                   separation.empcode.SelectedItem = "Retirement"
-                   separation.hrpass.Text = "wrong"
-                   Assert.Throws(Of Net.Mail.SmtpException)(Sub() Ui.ClickAndConfirm(separation.sendbutton))
-                   Assert.Equal("wrong", separation.hrpass.Text)
-                   separation.Close()
-                   Dim temp = Ui.Open(Of Form6)(Function(start) start.tempbutton)
-                   temp.hrpass.Text = "wrong"
-                   Assert.Throws(Of Net.Mail.SmtpException)(Sub() Ui.ClickAndConfirm(temp.sendbutton))
-                   Assert.Equal("wrong", temp.hrpass.Text)
-                   temp.Close()
+                   For Each pair In SendingForms
+                       Dim form = Ui.Open(Of Form)(pair.Key)
+                       Dim controls = pair.Value(form)
+                       controls(1).Text = "wrong"
+                       Assert.Equal("Error", Ui.ClickAndConfirm(controls(2)))
+                       Assert.Equal("wrong", controls(1).Text)
+                       form.Close()
+                   Next
+                   Dim settings = Ui.Open(Of Form7)(Function(start) start.setbutton)
+                   settings.hrpass.Text = "wrong"
+                   Assert.Equal("Error", Ui.ClickAndConfirm(settings.Button2))
+                   Assert.Equal("wrong", settings.hrpass.Text)
+                   settings.Close()
                End Sub)
         Assert.Empty(Mail.Received())
     End Sub

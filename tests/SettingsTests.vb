@@ -39,4 +39,17 @@ Public Class SettingsTests
         Assert.Equal({"group@hr.example"}, sent.List("Cc"))
         Assert.Contains("Test Successful.", sent.Body)
     End Sub
+
+    <Fact>
+    Sub TestSettingsWithNoSavedRepShowsTheErrorAndKeepsThePassword()
+        Ui.Run(Sub()
+                   Mail.SaveSettings("rep@hr.example")
+                   Dim settings = Ui.Open(Of Form7)(Function(start) start.setbutton)
+                   settings.hrpass.Text = Mail.Password
+                   Assert.Equal("Error", Ui.ClickAndConfirm(settings.Button2))
+                   Assert.Equal(Mail.Password, settings.hrpass.Text)
+                   settings.Close()
+               End Sub)
+        Assert.Empty(Mail.Received())
+    End Sub
 End Class
