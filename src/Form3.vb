@@ -19,14 +19,14 @@ Public Class Form3
         email.IsBodyHtml = True
         email.Body = "<img src=""https://www.contoso.example/wp-content/uploads/2019/05/hrlogoweb.png""><br><br>"
         ' The reason code is sent as the box shows it, blank when none is picked, as is a date
-        ' that was never picked.
+        ' that was never picked. Typed text is HTML-encoded so that it reads as typed.
         email.Body &= intro &
-                "<br><br>Name: " & empname.Text &
-                "<br>Position/Title: " & emptitle.Text &
-                "<br>Location: " & emploc.Text &
+                "<br><br>Name: " & Net.WebUtility.HtmlEncode(empname.Text) &
+                "<br>Position/Title: " & Net.WebUtility.HtmlEncode(emptitle.Text) &
+                "<br>Location: " & Net.WebUtility.HtmlEncode(emploc.Text) &
                 "<br>Separation Date: " & If(empend.Format = DateTimePickerFormat.Custom, "", CStr(empend.Value.Date())) &
-                "<br>Reason Code: " & empcode.Text &
-                "<br>Reason Description: " & empreason.Text &
+                "<br>Reason Code: " & Net.WebUtility.HtmlEncode(empcode.Text) &
+                "<br>Reason Description: " & Net.WebUtility.HtmlEncode(empreason.Text) &
                 "<br><br>" & outro
         email.Body &= "<br><br><img src=""https://www.contoso.example/wp-content/uploads/2019/05/Company-Button.png"">"
 
@@ -78,13 +78,13 @@ Public Class Form3
         email.IsBodyHtml = True
         email.Body = "<img src=""https://www.contoso.example/wp-content/uploads/2019/05/hrlogoweb.png""><br><br>"
         email.Body &= intro &
-                "<br><br>Name: " & empname.Text &
-                "<br>Position/Title: " & emptitle.Text &
-                "<br>Location: " & emploc.Text &
+                "<br><br>Name: " & Net.WebUtility.HtmlEncode(empname.Text) &
+                "<br>Position/Title: " & Net.WebUtility.HtmlEncode(emptitle.Text) &
+                "<br>Location: " & Net.WebUtility.HtmlEncode(emploc.Text) &
                 "<br>Separation Date: " & If(empend.Format = DateTimePickerFormat.Custom, "", CStr(empend.Value.Date())) &
-                "<br>Reason Code: " & empcode.Text &
-                "<br>Reason Description: " & empreason.Text &
-                "<br>Finance Only Note: " & empFinNote.Text &
+                "<br>Reason Code: " & Net.WebUtility.HtmlEncode(empcode.Text) &
+                "<br>Reason Description: " & Net.WebUtility.HtmlEncode(empreason.Text) &
+                "<br>Finance Only Note: " & Net.WebUtility.HtmlEncode(empFinNote.Text) &
                 "<br><br>" & outro
         email.Body &= "<br><br><img src=""https://www.contoso.example/wp-content/uploads/2019/05/Company-Button.png"">"
 

@@ -23,8 +23,8 @@ Public Class Form4
         email.IsBodyHtml = True
 
         email.Body = "<img src=""https://www.contoso.example/wp-content/uploads/2019/05/hrlogoweb.png"">" & "<br><br>"
-        ' A date never picked is left blank.
-        email.Body += intro & "<br><br>" & "Name: " & empname.Text & "<br>" & "Position/Title: " & emptitle.Text & "<br>" & "Labor Cat: " & emplabor.Text & "<br>" & "Charge: " & empcharge.Text & "<br>" & "Effective Date: " & If(empchange.Format = DateTimePickerFormat.Custom, "", CStr(empchange.Value.Date)) & "<br>" & "Supervisor: " & empsuper.Text & "<br>" & "Location: " & emploc.Text & "<br>" & "Program: " & empprog.Text & "<br>" & "CBA: " & empcba.Text & "<br>" & "Technology Needs: " & emptech.Text & "<br>" & "Additional Notes: " & empnotes.Text & "<br><br>" & outro
+        ' Typed text is HTML-encoded so that it reads as typed; a date never picked is left blank.
+        email.Body += intro & "<br><br>" & "Name: " & Net.WebUtility.HtmlEncode(empname.Text) & "<br>" & "Position/Title: " & Net.WebUtility.HtmlEncode(emptitle.Text) & "<br>" & "Labor Cat: " & Net.WebUtility.HtmlEncode(emplabor.Text) & "<br>" & "Charge: " & Net.WebUtility.HtmlEncode(empcharge.Text) & "<br>" & "Effective Date: " & If(empchange.Format = DateTimePickerFormat.Custom, "", CStr(empchange.Value.Date)) & "<br>" & "Supervisor: " & Net.WebUtility.HtmlEncode(empsuper.Text) & "<br>" & "Location: " & Net.WebUtility.HtmlEncode(emploc.Text) & "<br>" & "Program: " & Net.WebUtility.HtmlEncode(empprog.Text) & "<br>" & "CBA: " & Net.WebUtility.HtmlEncode(empcba.Text) & "<br>" & "Technology Needs: " & Net.WebUtility.HtmlEncode(emptech.Text) & "<br>" & "Additional Notes: " & Net.WebUtility.HtmlEncode(empnotes.Text) & "<br><br>" & outro
         email.Body += "<br><br>" & "<img src=""https://www.contoso.example/wp-content/uploads/2019/05/Contoso-Button.png"">"
 
         If My.Settings.General1.Length > 0 Then

@@ -17,8 +17,9 @@ Public Class Form8
         email.IsBodyHtml = True
         email.Body = "<img src=" & Chr(34) & "https://www.dradeto-hq.example/wp-content/uploads/2019/05/hrlogoweb.png" & Chr(34) & ">" & "<br><br>"
         ' .Date has a midnight time, so VB string conversion prints only the date, in the current
-        ' culture's short format; a date never picked is left blank.
-        email.Body &= intro & "<br><br>Name: " & empname.Text & "<br>Start Date: " & If(empchange.Format = DateTimePickerFormat.Custom, "", CStr(empchange.Value.Date)) & "<br>Notes: " & empnotes.Text & "<br><br>" & outro
+        ' culture's short format; a date never picked is left blank. Typed text is HTML-encoded so
+        ' that it reads as typed.
+        email.Body &= intro & "<br><br>Name: " & Net.WebUtility.HtmlEncode(empname.Text) & "<br>Start Date: " & If(empchange.Format = DateTimePickerFormat.Custom, "", CStr(empchange.Value.Date)) & "<br>Notes: " & Net.WebUtility.HtmlEncode(empnotes.Text) & "<br><br>" & outro
         email.Body &= "<br><br>" & "<img src=" & Chr(34) & "https://www.dradeto-hq.example/wp-content/uploads/2019/05/DRADETO-Button.png" & Chr(34) & ">"
         ' Empty settings are skipped because adding an empty string to an address collection
         ' throws.
