@@ -4,7 +4,7 @@ Public Class Form3
     Dim email As New MailMessage
     Dim smtp As New SmtpClient
     Dim mail As MailAddress
-    Dim intro, outro, tofield As String
+    Dim intro, outro As String
 
     Private Sub sendbutton_Click(sender As Object, e As EventArgs) Handles sendbutton.Click
 
@@ -57,9 +57,8 @@ Public Class Form3
             smtp.EnableSsl = True
             smtp.Port = 587
             smtp.Host = My.Settings.SmtpHost
-            tofield = My.Settings.HRUser
             email.From = New MailAddress(My.Settings.HRRep)
-            smtp.Credentials = New Net.NetworkCredential(tofield, hrpass.Text)
+            smtp.Credentials = New Net.NetworkCredential(My.Settings.HRUser, hrpass.Text)
             ' Send blocks; if it throws, the finance notice is not sent and the password stays in the
             ' box.
             smtp.Send(email)
@@ -102,9 +101,8 @@ Public Class Form3
             smtp.EnableSsl = True
             smtp.Port = 587
             smtp.Host = My.Settings.SmtpHost
-            tofield = My.Settings.HRUser
             email.From = New MailAddress(My.Settings.HRRep)
-            smtp.Credentials = New Net.NetworkCredential(tofield, hrpass.Text)
+            smtp.Credentials = New Net.NetworkCredential(My.Settings.HRUser, hrpass.Text)
             smtp.Send(email)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")

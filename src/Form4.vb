@@ -5,7 +5,6 @@ Public Class Form4
     Dim mail As MailAddress
     Dim intro As String
     Dim outro As String
-    Dim tofield As String
     ''' <summary>
     ''' Builds and sends one notification per click. The message and client are form fields reused
     ''' on every send, so per-send state is reset here.
@@ -114,10 +113,9 @@ Public Class Form4
             smtp.EnableSsl = True
             smtp.Port = 587
             smtp.Host = My.Settings.SmtpHost
-            tofield = My.Settings.HRUser
             email.From = New MailAddress(My.Settings.HRRep)
 
-            smtp.Credentials = New System.Net.NetworkCredential(tofield, hrpass.Text)
+            smtp.Credentials = New System.Net.NetworkCredential(My.Settings.HRUser, hrpass.Text)
 
             smtp.Send(email)
         Catch ex As Exception

@@ -6,7 +6,6 @@ Public Class Form5
     Dim mail As MailAddress
     Dim intro As String
     Dim outro As String
-    Dim tofield As String
 
     Private Sub sendbutton_Click(sender As Object, e As EventArgs) Handles sendbutton.Click
         intro = "DRADETO has initiated an employee finance change. Below you will find the information you need to perform employee finance change tasks."
@@ -51,11 +50,10 @@ Public Class Form5
             ' With EnableSsl on port 587, SmtpClient upgrades the connection with STARTTLS.
             smtp.Port = 587
             smtp.Host = My.Settings.SmtpHost
-            tofield = My.Settings.HRUser
             email.From = New MailAddress(My.Settings.HRRep)
             ' The sign-in name comes from settings, and the password is whatever was typed for this
             ' send.
-            smtp.Credentials = New Net.NetworkCredential(tofield, hrpass.Text)
+            smtp.Credentials = New Net.NetworkCredential(My.Settings.HRUser, hrpass.Text)
 
             ' If Send throws, the confirmation and the password clearing below are skipped.
             smtp.Send(email)

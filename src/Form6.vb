@@ -12,7 +12,6 @@ Public Class Form6
     Dim mail As MailAddress
     Dim intro As String
     Dim outro As String
-    Dim tofield As String
     Private Sub sendbutton_Click(sender As Object, e As EventArgs) Handles sendbutton.Click
         'Opening and closing notification email
 
@@ -98,11 +97,9 @@ Public Class Form6
             smtp.Port = 587
             smtp.Host = My.Settings.SmtpHost
 
-            tofield = My.Settings.HRUser
-
             email.From = New MailAddress(My.Settings.HRRep)
             ' The login comes from HRUser while the sender comes from HRRep.
-            smtp.Credentials = New System.Net.NetworkCredential(tofield, hrpass.Text)
+            smtp.Credentials = New System.Net.NetworkCredential(My.Settings.HRUser, hrpass.Text)
 
             ' An exception here ends the handler before the finance email is sent, and the password
             ' stays in the box.
@@ -161,10 +158,8 @@ Public Class Form6
             smtp.Port = 587
             smtp.Host = My.Settings.SmtpHost
 
-            tofield = My.Settings.HRUser
-
             email.From = New MailAddress(My.Settings.HRRep)
-            smtp.Credentials = New System.Net.NetworkCredential(tofield, hrpass.Text)
+            smtp.Credentials = New System.Net.NetworkCredential(My.Settings.HRUser, hrpass.Text)
 
             smtp.Send(email)
         Catch ex As Exception

@@ -5,7 +5,6 @@ Public Class Form7
     Dim mail As Net.Mail.MailAddress
     Dim intro As String
     Dim outro As String
-    Dim tofield As String
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         My.Settings.HRRep = emphrrep.Text
@@ -71,10 +70,8 @@ Public Class Form7
             'enters SMTP email client info
             smtp.Port = 587
             smtp.Host = My.Settings.SmtpHost
-            ' tofield holds the saved user name used as the login for the credential, not a recipient.
-            tofield = My.Settings.HRUser
             email.From = New System.Net.Mail.MailAddress(My.Settings.HRRep)
-            smtp.Credentials = New System.Net.NetworkCredential(tofield, hrpass.Text)
+            smtp.Credentials = New System.Net.NetworkCredential(My.Settings.HRUser, hrpass.Text)
             'sends email
             smtp.Send(email)
         Catch ex As Exception

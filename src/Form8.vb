@@ -5,7 +5,6 @@ Public Class Form8
     Dim mail As MailAddress
     Dim intro As String
     Dim outro As String
-    Dim tofield As String
     Private Sub sendbutton_Click(sender As Object, e As EventArgs) Handles sendbutton.Click
         intro = "DRADETO has updated the itinerary for a new employee. Below you will find the information you need to perform new hire tasks."
         outro = "Please email HR if you have any questions.<br>"
@@ -73,9 +72,8 @@ Public Class Form8
             smtp.Port = 587
             smtp.Host = My.Settings.SmtpHost
 
-            tofield = My.Settings.HRUser
             email.From = New MailAddress(My.Settings.HRRep)
-            smtp.Credentials = New System.Net.NetworkCredential(tofield, hrpass.Text)
+            smtp.Credentials = New System.Net.NetworkCredential(My.Settings.HRUser, hrpass.Text)
             ' If Send throws, the confirmation and the password clearing below are skipped.
             smtp.Send(email)
         Catch ex As Exception
